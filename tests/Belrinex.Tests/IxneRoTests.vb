@@ -51,7 +51,7 @@ Public Class IxneRoTests
     End Sub
 
     <Fact>
-    Public Sub Job1_RecordsAdmissionsWithSelfNumberedKeys()
+    Public Sub RecordsAdmissionsWithSelfNumberedKeys()
         Dim data As New IxneRo()
         Dim first As IxneRo.AdmissionsRow = AddFull(data)
         Dim second As IxneRo.AdmissionsRow = data.Admissions.NewAdmissionsRow()
@@ -69,7 +69,7 @@ Public Class IxneRoTests
     End Sub
 
     <Fact>
-    Public Sub Job2_FindsAdmissionByNumber()
+    Public Sub FindsAdmissionByNumber()
         Dim data As IxneRo = Sample()
         Assert.Equal(1002, data.Admissions.FindByAdmID(-2).PerID)
         Assert.Same(data.Admissions(0), data.Admissions.FindByAdmID(-1))
@@ -77,7 +77,7 @@ Public Class IxneRoTests
     End Sub
 
     <Fact>
-    Public Sub Job3_EmptyFieldsAreToldAndSet()
+    Public Sub EmptyFieldsAreToldAndSet()
         Dim data As IxneRo = Sample()
         Dim row As IxneRo.AdmissionsRow = data.Admissions.FindByAdmID(-2)
         Assert.True(row.IsGenraLIDNull())
@@ -109,7 +109,7 @@ Public Class IxneRoTests
     End Sub
 
     <Fact>
-    Public Sub Job4_EditAndRemoveRaiseTypedEvents()
+    Public Sub EditAndRemoveRaiseTypedEvents()
         Dim data As New IxneRo()
         Dim row As IxneRo.AdmissionsRow = Nothing
         Dim seen As New List(Of String)
@@ -134,7 +134,7 @@ Public Class IxneRoTests
     End Sub
 
     <Fact>
-    Public Sub Job5_PersonalDataRecordsEmptiesAndRemovesNames()
+    Public Sub PersonalDataRecordsEmptiesAndRemovesNames()
         Dim data As New IxneRo()
         Dim seen As New List(Of String)
         Dim rows As New List(Of IxneRo.PersonalDataRow)
@@ -161,7 +161,7 @@ Public Class IxneRoTests
     End Sub
 
     <Fact>
-    Public Sub Job6_SavesAndLoadsXmlFile()
+    Public Sub SavesAndLoadsXmlFile()
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".xml")
         Try
             Sample().WriteXml(path, XmlWriteMode.WriteSchema)
@@ -176,7 +176,7 @@ Public Class IxneRoTests
     <Theory>
     <InlineData(SchemaSerializationMode.IncludeSchema)>
     <InlineData(SchemaSerializationMode.ExcludeSchema)>
-    Public Sub Job7_SendsThroughXmlSerializer(mode As SchemaSerializationMode)
+    Public Sub SendsThroughXmlSerializer(mode As SchemaSerializationMode)
         Dim data As IxneRo = Sample()
         data.SchemaSerializationMode = mode
         Dim serializer As New XmlSerializer(GetType(IxneRo))
@@ -187,7 +187,7 @@ Public Class IxneRoTests
     End Sub
 
     <Fact>
-    Public Sub Job7_SchemaIsAddedToASetOnce()
+    Public Sub SchemaIsAddedToASetOnce()
         Dim schemas As New Xml.Schema.XmlSchemaSet()
         IxneRo.GetTypedDataSetSchema(schemas)
         IxneRo.GetTypedDataSetSchema(schemas)
@@ -200,7 +200,7 @@ Public Class IxneRoTests
     End Sub
 
     <Fact>
-    Public Sub Job8_ClonesAndCopies()
+    Public Sub ClonesAndCopies()
         Dim data As IxneRo = Sample()
         Dim clone As IxneRo = CType(data.Clone(), IxneRo)
         Assert.Equal(0, clone.Admissions.Count)
@@ -219,7 +219,7 @@ Public Class IxneRoTests
     <Theory>
     <InlineData(SchemaSerializationMode.IncludeSchema)>
     <InlineData(SchemaSerializationMode.ExcludeSchema)>
-    Public Sub Job9_SendsThroughBinaryFormatter(mode As SchemaSerializationMode)
+    Public Sub SendsThroughBinaryFormatter(mode As SchemaSerializationMode)
         Dim data As IxneRo = Sample()
         data.SchemaSerializationMode = mode
         Dim formatter As New BinaryFormatter()
